@@ -3,8 +3,8 @@ Public Class Teclado
     Dim Shifted As Boolean = False
     Dim Tilde As Boolean = False
     ''' <summary>
-    ''' This matches the designer height of the control and the panel. Both resize steps depend on
-    ''' these two values.
+    ''' The designer height of the control and the panel. Both resize steps depend on these two
+    ''' values, so Teclado_Load replaces the first with the height that autoscaling gave.
     ''' </summary>
     Dim AlturaTecladoEstandar As Integer = 246
     Dim AlturaTecladoMinimizado As Integer = 50
@@ -14,6 +14,7 @@ Public Class Teclado
     ''' lower case with no accent pending.
     ''' </summary>
     Private Sub Teclado_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AlturaTecladoEstandar = Me.Height
         btEspacio.Texto = " "
         btGuion.Texto = "-"
         btPunto.Texto = "."

@@ -5,7 +5,7 @@
 Module Ejemplo
     Sub Main()
         Dim formulario As New Form With {.Text = "Teclado", .ClientSize = New Size(1200, 360)}
-        Dim campo As New TextBox With {.Multiline = True, .Dock = DockStyle.Top, .Height = 90}
+        Dim campo As New TextBox With {.Multiline = True, .AcceptsReturn = True, .Dock = DockStyle.Top, .Height = 90}
         Dim teclado As New Teclado.Teclado With {.Width = formulario.ClientSize.Width}
         teclado.Top = formulario.ClientSize.Height - teclado.Height
         teclado.Anchor = AnchorStyles.Left Or AnchorStyles.Right Or AnchorStyles.Bottom

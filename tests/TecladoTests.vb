@@ -40,6 +40,11 @@ Public Class TecladoTests
         Loop Until hecho() OrElse Date.Now > limite
     End Sub
 
+    ''' <summary>The labels of the named keys, joined by "|".</summary>
+    Private Function Textos(ByVal nombres As String) As String
+        Return String.Join("|", nombres.Split(" "c).Select(Function(n) Tecla(n).Texto))
+    End Function
+
     ''' <summary>Clicks each named key in the middle and lets the form handle what it typed.</summary>
     Private Sub Pulsar(ByVal ParamArray nombres() As String)
         For Each nombre In nombres
@@ -52,9 +57,8 @@ Public Class TecladoTests
 
     <Fact>
     Public Sub J1_muestra_cada_tecla_con_su_texto()
-        Dim nombres = "bt1 bt2 bt3 bt4 bt5 bt6 bt7 bt8 bt9 bt0 btBorrar btQ btW btE btR btT btY btU btI btO btP btCc btEnter btA btS btD btF btG btH btJ btK btL btNn btTilde btShift btZ btX btC btV btB btN btM btComa btPunto btGuion btMinimizar btEspacio"
-        Dim textos = String.Join("|", nombres.Split(" "c).Select(Function(n) Tecla(n).Texto))
-        Assert.Equal("1|2|3|4|5|6|7|8|9|0|< Borrar|q|w|e|r|t|y|u|i|o|p|ç|Enter|a|s|d|f|g|h|j|k|l|ñ|'|MAYÚSCULAS|z|x|c|v|b|n|m|,|.|-|Minimizar| ", textos)
+        Assert.Equal("1|2|3|4|5|6|7|8|9|0|< Borrar|q|w|e|r|t|y|u|i|o|p|ç|Enter|a|s|d|f|g|h|j|k|l|ñ|'|MAYÚSCULAS|z|x|c|v|b|n|m|,|.|-|Minimizar| ",
+                     Textos("bt1 bt2 bt3 bt4 bt5 bt6 bt7 bt8 bt9 bt0 btBorrar btQ btW btE btR btT btY btU btI btO btP btCc btEnter btA btS btD btF btG btH btJ btK btL btNn btTilde btShift btZ btX btC btV btB btN btM btComa btPunto btGuion btMinimizar btEspacio"))
     End Sub
 
     <Fact>
@@ -66,18 +70,16 @@ Public Class TecladoTests
     <Fact>
     Public Sub J3_mayusculas_hasta_pulsarla_otra_vez()
         Pulsar("btShift")
-        Dim nombres = "btShift bt1 bt2 bt3 bt4 bt5 bt6 bt7 bt8 bt9 bt0 btQ btA btNn btM btComa btPunto btGuion"
-        Dim textos = String.Join(" ", nombres.Split(" "c).Select(Function(n) Tecla(n).Texto))
-        Assert.Equal("minúsculas ! @ "" # + % && ( ) = Q A Ñ M ; : _", textos)
+        Assert.Equal("minúsculas|!|@|""|#|+|%|&&|(|)|=|Q|A|Ñ|M|;|:|_", Textos("btShift bt1 bt2 bt3 bt4 bt5 bt6 bt7 bt8 bt9 bt0 btQ btA btNn btM btComa btPunto btGuion"))
         Pulsar("btQ", "btZ", "btShift", "btQ")
         Assert.Equal("QZq", campo.Text)
-        Assert.Equal("MAYÚSCULAS 1 a", $"{Tecla("btShift").Texto} {Tecla("bt1").Texto} {Tecla("btA").Texto}")
+        Assert.Equal("MAYÚSCULAS|1|a", Textos("btShift bt1 btA"))
     End Sub
 
     <Fact>
     Public Sub J4_tilde_y_consonante_envia_el_apostrofo_y_la_tecla()
         Pulsar("btTilde")
-        Assert.Equal("áéíóú", String.Concat({"btA", "btE", "btI", "btO", "btU"}.Select(Function(n) Tecla(n).Texto)))
+        Assert.Equal("á|é|í|ó|ú", Textos("btA btE btI btO btU"))
         Pulsar("btS", "btA")
         Assert.Equal(3, recibidas)
         Assert.EndsWith("sa", campo.Text)

@@ -111,8 +111,7 @@ Public Class Teclado
 
     Sub Minimizar() Handles btMinimizar.ButtonClick
         Me.Height = AlturaTecladoMinimizado
-        ' Moves the top down by 246 - 50 = 196 so the bottom edge stays where it was while the
-        ' height shrinks.
+        ' Moves the top down by the height it loses, so the bottom edge stays where it was.
         Me.Top = Me.Top + AlturaTecladoEstandar - AlturaTecladoMinimizado
         btMaximizar.Visible = True
     End Sub
@@ -120,7 +119,7 @@ Public Class Teclado
     Private Sub Maximizar() Handles btMaximizar.ButtonClick
         btMaximizar.Visible = False
         Me.Height = AlturaTecladoEstandar
-        ' Undoes the 196-pixel shift made when minimizing, so the bottom edge stays fixed again.
+        ' Undoes the shift made when minimizing, so the bottom edge stays fixed again.
         Me.Top = Me.Top - AlturaTecladoEstandar + AlturaTecladoMinimizado
     End Sub
 

@@ -56,19 +56,19 @@ Public Class TecladoTests
     End Sub
 
     <Fact>
-    Public Sub J1_muestra_cada_tecla_con_su_texto()
+    Public Sub Muestra_cada_tecla_con_su_texto()
         Assert.Equal("1|2|3|4|5|6|7|8|9|0|< Borrar|q|w|e|r|t|y|u|i|o|p|ç|Enter|a|s|d|f|g|h|j|k|l|ñ|'|MAYÚSCULAS|z|x|c|v|b|n|m|,|.|-|Minimizar| ",
                      Textos("bt1 bt2 bt3 bt4 bt5 bt6 bt7 bt8 bt9 bt0 btBorrar btQ btW btE btR btT btY btU btI btO btP btCc btEnter btA btS btD btF btG btH btJ btK btL btNn btTilde btShift btZ btX btC btV btB btN btM btComa btPunto btGuion btMinimizar btEspacio"))
     End Sub
 
     <Fact>
-    Public Sub J2_escribe_la_tecla_en_el_campo()
+    Public Sub Escribe_la_tecla_en_el_campo()
         Pulsar("btH", "btO", "btL", "btA", "btEspacio", "bt1", "btComa", "btPunto", "btGuion")
         Assert.Equal("hola 1,.-", campo.Text)
     End Sub
 
     <Fact>
-    Public Sub J3_mayusculas_hasta_pulsarla_otra_vez()
+    Public Sub Mayusculas_hasta_pulsarla_otra_vez()
         Pulsar("btShift")
         Assert.Equal("minúsculas|!|@|""|#|+|%|&&|(|)|=|Q|A|Ñ|M|;|:|_", Textos("btShift bt1 bt2 bt3 bt4 bt5 bt6 bt7 bt8 bt9 bt0 btQ btA btNn btM btComa btPunto btGuion"))
         Pulsar("btQ", "btZ", "btShift", "btQ")
@@ -77,7 +77,7 @@ Public Class TecladoTests
     End Sub
 
     <Fact>
-    Public Sub J4_tilde_y_consonante_envia_el_apostrofo_y_la_tecla()
+    Public Sub Tilde_y_consonante_envia_el_apostrofo_y_la_tecla()
         Pulsar("btTilde")
         Assert.Equal("á|é|í|ó|ú", Textos("btA btE btI btO btU"))
         Pulsar("btS", "btA")
@@ -104,20 +104,20 @@ Public Class TecladoTests
     End Sub
 
     <Fact>
-    Public Sub J5_borrar_quita_el_ultimo_caracter_y_la_tilde()
+    Public Sub Borrar_quita_el_ultimo_caracter_y_la_tilde()
         Pulsar("btH", "btO", "btBorrar", "btTilde", "btBorrar", "btA")
         Assert.Equal((5, "a"), (recibidas, campo.Text))
     End Sub
 
     <Fact>
-    Public Sub J6_enter_escribe_una_linea_nueva_y_quita_la_tilde()
+    Public Sub Enter_escribe_una_linea_nueva_y_quita_la_tilde()
         Pulsar("btH", "btTilde", "btEnter", "btO")
         Assert.Equal(3, recibidas)
         Assert.Equal({"h", "o"}, campo.Lines)
     End Sub
 
     <Fact>
-    Public Sub J7_minimizar_deja_una_barra_que_muestra_el_teclado()
+    Public Sub Minimizar_deja_una_barra_que_muestra_el_teclado()
         Dim alto = teclado.Height, abajo = teclado.Bottom
         Pulsar("btMinimizar")
         Assert.Equal((50, abajo, "Mostrar teclado"), (teclado.Height, teclado.Bottom, Tecla("btMaximizar").Texto))
@@ -128,7 +128,7 @@ Public Class TecladoTests
     End Sub
 
     <Fact>
-    Public Sub J8_las_teclas_quedan_en_el_centro()
+    Public Sub Las_teclas_quedan_en_el_centro()
         teclado.Width = 1400
         Dim panel = teclado.Controls(0)
         Assert.InRange(teclado.Width - panel.Right - panel.Left, -1, 1)
